@@ -1,0 +1,67 @@
+using System;
+using System.IO;
+using Xunit;
+
+namespace MilaRel.IniLib.Tests
+{
+    public class Read_Write_IniTests
+    {
+        private static Read_Write_INI NewIni(string name)
+        {
+            var ini = new Read_Write_INI(name);
+            File.Delete(ini.GetFullPath);
+            return ini;
+        }
+
+        [Fact]
+        public void WriteThenReadGivesTheValuesBack()
+        {
+            var ini = NewIni("write_read");
+            ini.Write("default_comport", "comport", "COM1");
+            ini.Write("default_comport", "baudrate", 9600);
+            ini.Write("default_comport", "comport", "/dev/ttyS0");
+
+            Assert.Equal("/dev/ttyS0", ini.Read("default_comport", "comport"));
+            Assert.Equal("9600", ini.Read("default_comport", "baudrate"));
+        }
+
+        [Fact]
+        public void MissingKeyGivesTheDefault()
+        {
+            var ini = NewIni("missing");
+            ini.Write("default_comport", "comport", "COM3");
+
+            Assert.Equal("COM1", ini.Read("default_comport", "baudrate", "COM1"));
+            Assert.Equal("COM1", ini.Read("other", "comport", "COM1"));
+            Assert.Null(ini.Read("default_comport", "parity"));
+        }
+
+        // Mono throws NullReferenceException after a call with a null string argument, once the
+        // call has done its work (README: what Mono does not do).
+        [Fact]
+        public void DeleteRemovesTheKeyOrTheWholeSection()
+        {
+            var ini = NewIni("delete");
+            ini.Write("one", "a", "1");
+            ini.Write("one", "b", "2");
+            ini.Write("two", "c", "3");
+
+            try { ini.Delete("one", "a"); } catch (NullReferenceException) { }
+            Assert.Equal("gone", ini.Read("one", "a", "gone"));
+            Assert.Equal("2", ini.Read("one", "b"));
+
+            try { ini.Delete("two"); } catch (NullReferenceException) { }
+            Assert.DoesNotContain("two", File.ReadAllText(ini.GetFullPath));
+            Assert.Equal("2", ini.Read("one", "b"));
+        }
+
+        [Fact]
+        public void NameBecomesAnIniFileInTheProgramFolder()
+        {
+            var ini = new Read_Write_INI("servirtport");
+
+            Assert.Equal("servirtport", ini.GetSet_Ini_Name);
+            Assert.Equal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "servirtport.ini"), ini.GetFullPath);
+        }
+    }
+}
