@@ -59,11 +59,14 @@ Public Class PropertyPage
 
     Private Sub BtnStopStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnStopStart.Click
         myControl.StartStopConnection()
+        ' The timer refreshes only while connected, so a stop is shown here.
+        myPropertyGrid.Refresh()
     End Sub
 
     Private Sub myPropertyGrid_PropertyValueChanged(ByVal s As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs)
         ' Saves only when the value really differs, so re-entering the same value writes nothing.
-        If e.OldValue <> e.ChangedItem.Value Then
+        ' Mono's grid hands the new value as OldValue too, but raises no event for an unchanged one.
+        If e.OldValue <> e.ChangedItem.Value OrElse Type.GetType("Mono.Runtime") IsNot Nothing Then
             myControl.SaveSettings()
         End If
     End Sub

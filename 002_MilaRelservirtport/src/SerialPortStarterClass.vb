@@ -63,4 +63,28 @@ Public Class SerialPortStarterClass
     Public Shared Property PortEncoding
     Public Shared send_clocktime As New ArrayList
     Public Shared zerocnt As Integer = 0
+
+    ''' <summary>
+    ''' Runs the form that the first argument names: none for the serial port's PropertyPage, or
+    ''' maxwell, metercall or gaugeset. What the two dialogs hand on is written to the console.
+    ''' </summary>
+    Public Shared Sub Main(ByVal args() As String)
+        Dim frm As Form
+        Select Case If(args.Length > 0, args(0).ToLower(), "")
+            Case "maxwell"
+                frm = New MaxwellFrm
+            Case "metercall"
+                Dim meter As New MeterCall
+                AddHandler meter.MeterCallEvent, Sub(sender, e) Console.WriteLine("MeterCallEvent Min={0} Max={1} IsFinal={2}", e.MinValue, e.MaxValue, e.IsFinal)
+                frm = meter
+            Case "gaugeset"
+                Dim gauge As New GaugeSet(myGaugeSet_Min, myGaugeSet_Max)
+                AddHandler gauge.GaugeisChangingEvent, Sub(sender, e) Console.WriteLine("GaugeisChangingEvent Min={0} Max={1} IsFinal={2}", _
+                    String.Join(";", e.dBmMinValues), String.Join(";", e.dBmMaxValues), e.IsFinal)
+                frm = gauge
+            Case Else
+                frm = New PropertyPage(New serial_port_control)
+        End Select
+        Application.Run(frm)
+    End Sub
 End Class
