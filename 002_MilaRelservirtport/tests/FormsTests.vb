@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class FormsTests
 
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
+    Friend Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
         Return DirectCast(frm.Controls.Find(name, True)(0), T)
     End Function
 

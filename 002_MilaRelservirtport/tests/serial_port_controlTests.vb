@@ -26,12 +26,28 @@ Public Class serial_port_controlTests
         End Try
     End Sub
 
+    ' The page's Stop/Start Com button on this machine's UART, /dev/ttyS0 (Mono's default port).
     <Fact>
-    Public Sub StartOnAMissingPortThrowsAndStaysDisconnected()
+    Public Sub StopStartComConnectsAndDisconnects()
+        Dim port As New serial_port_control
+        port.PortName = "/dev/ttyS0"
+        Using page As New PropertyPage(port)
+            page.Show()
+            FormsTests.Find(Of Button)(page, "BtnStopStart").PerformClick()
+            Assert.Equal(serial_port_control.StatusCom.Connected, port.Status)
+            FormsTests.Find(Of Button)(page, "BtnStopStart").PerformClick()
+            Assert.Equal(serial_port_control.StatusCom.Disconnected, port.Status)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StopStartComOnAMissingPortThrowsAndStaysDisconnected()
         Dim port As New serial_port_control
         port.PortName = "/dev/ttyMissing0"
-
-        Assert.Throws(Of IOException)(Sub() port.StartStopConnection())
-        Assert.Equal(serial_port_control.StatusCom.Disconnected, port.Status)
+        Using page As New PropertyPage(port)
+            page.Show()
+            Assert.Throws(Of IOException)(Sub() FormsTests.Find(Of Button)(page, "BtnStopStart").PerformClick())
+            Assert.Equal(serial_port_control.StatusCom.Disconnected, port.Status)
+        End Using
     End Sub
 End Class
