@@ -6,7 +6,6 @@
  * characters as the managed string counts them.
  */
 #include <stdio.h>
-#include <stdlib.h>
 #include <string.h>
 #include <strings.h>
 
@@ -18,7 +17,7 @@ static int count;
 
 static void load(const char *file)
 {
-    FILE *f = fopen(file, "r");
+    FILE *f = file ? fopen(file, "r") : NULL;
     count = 0;
     if (!f)
         return;
@@ -53,9 +52,8 @@ static char *trim(const char *s, size_t n, char *out)
 /* The section's name when line i is a "[section]" line, else NULL. */
 static char *section_of(int i, char *out)
 {
-    char *open = strchr(lines[i], '['), *close = strchr(lines[i], ']');
-    char start[2];
-    if (!open || !close || close < open || *trim(lines[i], open - lines[i], start))
+    char *open = lines[i] + strspn(lines[i], " \t"), *close = strchr(open, ']');
+    if (*open != '[' || !close)
         return NULL;
     return trim(open + 1, close - open - 1, out);
 }
