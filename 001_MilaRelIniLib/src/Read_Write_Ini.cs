@@ -26,6 +26,13 @@ namespace MilaRel.IniLib
 		private static extern int WritePrivateProfileString([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpKeyName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpString, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
 		[DllImport("kernel32", EntryPoint = "GetPrivateProfileStringW", SetLastError = true, CharSet = CharSet.Unicode, ExactSpelling = true)]
 		private static extern int GetPrivateProfileString([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpKeyName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpDefault, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpReturnedString, int nSize, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
+		// Null arguments go as IntPtr.Zero: Mono's marshaller throws on a null VBByRefStr after the call.
+		[DllImport("kernel32", EntryPoint = "GetPrivateProfileStringW", SetLastError = true, CharSet = CharSet.Unicode, ExactSpelling = true)]
+		private static extern int GetPrivateProfileString([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, IntPtr lpKeyName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpDefault, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpReturnedString, int nSize, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
+		[DllImport("kernel32", EntryPoint = "WritePrivateProfileStringW", SetLastError = true, CharSet = CharSet.Unicode, ExactSpelling = true)]
+		private static extern int WritePrivateProfileString([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpKeyName, IntPtr lpString, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
+		[DllImport("kernel32", EntryPoint = "WritePrivateProfileStringW", SetLastError = true, CharSet = CharSet.Unicode, ExactSpelling = true)]
+		private static extern int WritePrivateProfileString([MarshalAs(UnmanagedType.VBByRefStr)] ref string lpApplicationName, IntPtr lpKeyName, IntPtr lpString, [MarshalAs(UnmanagedType.VBByRefStr)] ref string lpFileName);
 
         [Browsable(true), Description("Copyrights & Credentials"), Category("Author Credits")]
         public string CopyRight { get { return m_copyright; } }
@@ -97,7 +104,10 @@ namespace MilaRel.IniLib
 			// This is a fixed 1024-character buffer. The API copies at most 1023 characters plus a
 			// terminating null, so longer values come back truncated.
 			string sRtn = Strings.Space(1024);
-			x = GetPrivateProfileString(ref SectionName, ref KeyName, ref DefaultValue, ref sRtn, sRtn.Length, ref this.sPath);
+			if (KeyName == null)
+				x = GetPrivateProfileString(ref SectionName, IntPtr.Zero, ref DefaultValue, ref sRtn, sRtn.Length, ref this.sPath);
+			else
+				x = GetPrivateProfileString(ref SectionName, ref KeyName, ref DefaultValue, ref sRtn, sRtn.Length, ref this.sPath);
 			// A zero count means nothing was copied. This happens for an empty stored value as
 			// well as for a missing entry with an empty default, so the caller cannot tell these
 			// two cases apart.
@@ -129,15 +139,12 @@ namespace MilaRel.IniLib
 			WritePrivateProfileString(ref SectionName, ref KeyName, ref sValue, ref this.sPath);
 		}
 		public void Delete(string SectionName, string KeyName) {
-			string val = null;
 			// A null value string tells the API to remove this key from the section.
-			WritePrivateProfileString(ref SectionName, ref KeyName, ref val, ref this.sPath);
+			WritePrivateProfileString(ref SectionName, ref KeyName, IntPtr.Zero, ref this.sPath);
 		}
 		public void Delete(string SectionName) {
-			string val = null;
-			string valb = null;
 			// A null key name tells the API to remove the whole section with all its keys.
-			WritePrivateProfileString(ref SectionName, ref val, ref valb, ref this.sPath);
+			WritePrivateProfileString(ref SectionName, IntPtr.Zero, IntPtr.Zero, ref this.sPath);
 		}
 	}
 }

@@ -36,8 +36,17 @@ namespace MilaRel.IniLib.Tests
             Assert.Null(ini.Read("default_comport", "parity"));
         }
 
-        // Mono throws NullReferenceException after a call with a null string argument, once the
-        // call has done its work (README: what Mono does not do).
+        [Fact]
+        public void ReadOfASectionGivesItsKeyNames()
+        {
+            var ini = NewIni("section");
+            ini.Write("default_comport", "comport", "COM1");
+            ini.Write("default_comport", "baudrate", 9600);
+            ini.Write("other", "parity", 0);
+
+            Assert.Equal("comport\0baudrate\0", ini.Read("default_comport"));
+        }
+
         [Fact]
         public void DeleteRemovesTheKeyOrTheWholeSection()
         {
@@ -46,11 +55,11 @@ namespace MilaRel.IniLib.Tests
             ini.Write("one", "b", "2");
             ini.Write("two", "c", "3");
 
-            try { ini.Delete("one", "a"); } catch (NullReferenceException) { }
+            ini.Delete("one", "a");
             Assert.Equal("gone", ini.Read("one", "a", "gone"));
             Assert.Equal("2", ini.Read("one", "b"));
 
-            try { ini.Delete("two"); } catch (NullReferenceException) { }
+            ini.Delete("two");
             Assert.DoesNotContain("two", File.ReadAllText(ini.GetFullPath));
             Assert.Equal("2", ini.Read("one", "b"));
         }
