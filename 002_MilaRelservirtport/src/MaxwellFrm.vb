@@ -81,7 +81,12 @@ Public Class MaxwellFrm
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start(LinkLabel1.Text)
+        ' Mono's shell-execute does not run xdg-open for a URL, so it is started by name there.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            System.Diagnostics.Process.Start("xdg-open", LinkLabel1.Text)
+        Else
+            System.Diagnostics.Process.Start(LinkLabel1.Text)
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
