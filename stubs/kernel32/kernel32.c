@@ -140,17 +140,11 @@ int GetPrivateProfileStringW(const char *app, const char *key, const char *def,
     char name[LINE_LEN], value[LINE_LEN];
     size_t pos = 0, limit;
     int start, end, line;
-    if (!ret || size <= 0)
-        return 0;
     limit = (size_t)size - 1;
     load(file);
     start = app && file ? find_section(app, &end) : -1;
     if (!key) {
         /* every key name of the section, each ended by a NUL, and one more NUL at the end */
-        if (size < 2) {
-            ret[0] = '\0';
-            return 0;
-        }
         limit = (size_t)size - 2;
         for (int i = start + 1; start >= 0 && i < end; i++) {
             if (!key_of(i, name))
