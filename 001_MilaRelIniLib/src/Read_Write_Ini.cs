@@ -48,9 +48,8 @@ namespace MilaRel.IniLib
             // class library constructor
             this.m_copyright = My.MyProject.Application.Info.Copyright;
             this.m_version = My.MyProject.Application.Info.Version.ToString();
-            // Assigning the field directly bypasses the GetSet_Ini_Name setter. As a result, sPath
-            // stays null until a name is assigned through the property.
-            this.ini_path_name = My.MyProject.Application.Info.Title;
+            // Going through the setter builds sPath from the application's title.
+            this.GetSet_Ini_Name = My.MyProject.Application.Info.Title;
         }
         public Read_Write_INI(string iniName)
         {

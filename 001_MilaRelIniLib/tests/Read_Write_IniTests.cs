@@ -71,6 +71,9 @@ namespace MilaRel.IniLib.Tests
 
             Assert.Equal("servirtport", ini.GetSet_Ini_Name);
             Assert.Equal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "servirtport.ini"), ini.GetFullPath);
+
+            var byTitle = new Read_Write_INI();
+            Assert.Equal(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, byTitle.GetSet_Ini_Name + ".ini"), byTitle.GetFullPath);
         }
     }
 }
