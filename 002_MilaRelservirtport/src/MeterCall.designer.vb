@@ -40,7 +40,7 @@ Partial Class MeterCall
         Me.MaxUpDown.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MaxUpDown.ForeColor = System.Drawing.Color.Red
         Me.MaxUpDown.Location = New System.Drawing.Point(175, 3)
-        Me.MaxUpDown.Maximum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.MaxUpDown.Maximum = New Decimal(New Integer() {1023, 0, 0, 0})
         Me.MaxUpDown.Minimum = New Decimal(New Integer() {1023, 0, 0, -2147483648})
         Me.MaxUpDown.Name = "MaxUpDown"
         Me.MaxUpDown.Size = New System.Drawing.Size(91, 20)

@@ -28,8 +28,8 @@ Public Class MeterCall
 
 	End Sub
 	''' <summary>
-	''' max must lie in -1023..0 and min in -1023..1023, the spin boxes' designer ranges, because
-	''' Load assigns them to Value, which throws outside them.
+	''' min and max must lie in -1023..1023, the spin boxes' designer range, because Load assigns
+	''' them to Value, which throws outside it.
 	''' </summary>
 	Public Sub New(ByVal min As Integer, ByVal max As Integer)
 

@@ -39,6 +39,14 @@ Public Class FormsTests
         Assert.Equal({-5, 0, False}, {events(0).MinValue, events(0).MaxValue, events(0).IsFinal})
         Assert.Equal({-5, -2, False}, {events(1).MinValue, events(1).MaxValue, events(1).IsFinal})
         Assert.Equal({-5, -2, True}, {events(2).MinValue, events(2).MaxValue, events(2).IsFinal})
+
+        ' The shared defaults, 0 to 10, load and come back as they are.
+        Using frm As New MeterCall(SerialPortStarterClass.myMeterCall_Min, SerialPortStarterClass.myMeterCall_Max)
+            AddHandler frm.MeterCallEvent, Sub(sender, e) events.Add(e)
+            frm.Show()
+            Find(Of Button)(frm, "Button1").PerformClick()
+        End Using
+        Assert.Equal({0, 10, True}, {events.Last.MinValue, events.Last.MaxValue, events.Last.IsFinal})
     End Sub
 
     <Fact>
