@@ -3,10 +3,7 @@ Imports System.ComponentModel
 
 Public Class PropertyPage
     Friend myPropertyGrid As PropertyGrid
-    ''' <summary>
-    ''' Shared, so constructing another page rebinds every open page to the newest control.
-    ''' </summary>
-    Private Shared myControl As serial_port_control
+    Private myControl As serial_port_control
 
     Sub New(ByVal ctrl As serial_port_control)
         ' This call is required by the Windows Form Designer.
@@ -18,6 +15,8 @@ Public Class PropertyPage
     End Sub
 
     Private Sub PropertyLoad(ByVal advanced As Boolean)
+        ' Disposing the former grid takes it off the form, so only the new one stays.
+        If myPropertyGrid IsNot Nothing Then myPropertyGrid.Dispose()
         myPropertyGrid = New System.Windows.Forms.PropertyGrid
         Me.Controls.Add(myPropertyGrid)
         myPropertyGrid.Dock = System.Windows.Forms.DockStyle.Fill

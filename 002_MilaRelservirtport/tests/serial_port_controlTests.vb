@@ -26,12 +26,15 @@ Public Class serial_port_controlTests
         End Try
     End Sub
 
-    ' The page's Stop/Start Com button on this machine's UART, /dev/ttyS0 (Mono's default port).
+    ' The page's Stop/Start Com button on this machine's UART, /dev/ttyS0 (Mono's default port),
+    ' with a later page open for another port.
     <Fact>
     Public Sub StopStartComConnectsAndDisconnects()
         Dim port As New serial_port_control
         port.PortName = "/dev/ttyS0"
-        Using page As New PropertyPage(port)
+        Dim other As New serial_port_control
+        other.PortName = "/dev/ttyMissing0"
+        Using page As New PropertyPage(port), otherPage As New PropertyPage(other)
             page.Show()
             FormsTests.Find(Of Button)(page, "BtnStopStart").PerformClick()
             Assert.Equal(serial_port_control.StatusCom.Connected, port.Status)
