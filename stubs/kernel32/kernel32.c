@@ -17,7 +17,7 @@ static int count;
 
 static void load(const char *file)
 {
-    FILE *f = file ? fopen(file, "r") : NULL;
+    FILE *f = fopen(file, "r");
     count = 0;
     if (!f)
         return;
@@ -142,7 +142,7 @@ int GetPrivateProfileStringW(const char *app, const char *key, const char *def,
     int start, end, line;
     limit = (size_t)size - 1;
     load(file);
-    start = app && file ? find_section(app, &end) : -1;
+    start = app ? find_section(app, &end) : -1;
     if (!key) {
         /* every key name of the section, each ended by a NUL, and one more NUL at the end */
         limit = (size_t)size - 2;
@@ -172,7 +172,7 @@ int WritePrivateProfileStringW(const char *app, const char *key, const char *val
 {
     char text[LINE_LEN];
     int start, end, line;
-    if (!app || !file)
+    if (!app)
         return 0;
     load(file);
     start = find_section(app, &end);
