@@ -15,14 +15,14 @@ Public Class GaugeSet
 
     Private Sub BtnSubmit_Volt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSubmit_Volt.Click
 
-        SubMitValues()
+        SubmitValues()
 
     End Sub
 #End Region
 
 #Region "GAUGESET FORM FUNCTION"
 
-    Private Sub SubMitValues()
+    Private Sub SubmitValues()
 
         ' Keep the index order the same as the constructor reads it: 0 dBm, 1 Watt, 2 Volt, 3 Rel
         ' dBm.

@@ -1,22 +1,22 @@
 Public Class MeterCall
 	Public Delegate Sub MeterCallisChangingHandle(ByVal sender As Object, ByVal e As EventArgsCom.MeterCallisChangingEventArgs)
 	Public Event MeterCallEvent As MeterCallisChangingHandle
-	Private m_minValuw As Integer = 0
-	Private m_maxValuw As Integer = 0
+	Private m_minValue As Integer = 0
+	Private m_maxValue As Integer = 0
 	Public Property MinValue() As Integer
 		Get
-			Return m_minValuw
+			Return m_minValue
 		End Get
 		Set(ByVal value As Integer)
-			m_minValuw = value
+			m_minValue = value
 		End Set
 	End Property
 	Public Property MaxValue() As Integer
 		Get
-			Return m_maxValuw
+			Return m_maxValue
 		End Get
 		Set(ByVal value As Integer)
-			m_maxValuw = value
+			m_maxValue = value
 		End Set
 	End Property
 	Public Sub New()
@@ -56,8 +56,8 @@ Public Class MeterCall
 		Me.WindowState = FormWindowState.Normal
 		' Each changed assignment raises ValueChanged, so the caller gets non-final events during
 		' load; max goes first, so that event still pairs it with min 0.
-		MaxUpDown.Value = CDec(m_maxValuw)
-		MinUpDown.Value = CDec(m_minValuw)
+		MaxUpDown.Value = CDec(m_maxValue)
+		MinUpDown.Value = CDec(m_minValue)
 		Button1.Focus()
 	End Sub
 

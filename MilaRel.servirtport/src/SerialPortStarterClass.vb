@@ -23,7 +23,7 @@ Public Class SerialPortStarterClass
     ''' </summary>
     Public Shared m_DataBits = New Integer() {4, 5, 6, 7, 8}
     Public Shared m_StopBits = New Double() {1, 1.5, 2}
-    Public Shared m_BautRate = New Integer() {300, _
+    Public Shared m_BaudRate = New Integer() {300, _
                                    600, _
                                    1200, _
                                    1800, _
