@@ -110,7 +110,7 @@ namespace MilaRel.IniLib
 			// A zero count means nothing was copied. This happens for an empty stored value as
 			// well as for a missing entry with an empty default, so the caller cannot tell these
 			// two cases apart.
-			if ((x > 0)) {
+			if (x > 0) {
 				objReturn = sRtn.Substring(0, x);
 			} else {
 				objReturn = null;

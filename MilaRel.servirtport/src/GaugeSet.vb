@@ -29,8 +29,7 @@ Public Class GaugeSet
         dBmMinValues = New String() {dBmMinBox.Text, WattMinBox.Text, VoltMinBox.Text, dBmMinRelBox.Text}
         dBmMaxValues = New String() {dBmMaxBox.Text, WattMaxBox.Text, VoltMaxBox.Text, dBmMaxRelBox.Text}
 
-        ' DirectCast is needed because the fields are typed Object.
-        Dim thisEvent As New EventArgsCom.GaugeisChangingEventArgs(DirectCast(dBmMinValues, String()), DirectCast(dBmMaxValues, String()), True)
+        Dim thisEvent As New EventArgsCom.GaugeisChangingEventArgs(dBmMinValues, dBmMaxValues, True)
 
         'trigger event that data is changed
         RaiseEvent GaugeisChangingEvent(Me, thisEvent)

@@ -56,8 +56,8 @@ Public Class MeterCall
 		Me.WindowState = FormWindowState.Normal
 		' Each changed assignment raises ValueChanged, so the caller gets non-final events during
 		' load; max goes first, so that event still pairs it with min 0.
-		MaxUpDown.Value = CDec(m_maxValue)
-		MinUpDown.Value = CDec(m_minValue)
+		MaxUpDown.Value = m_maxValue
+		MinUpDown.Value = m_minValue
 		Button1.Focus()
 	End Sub
 
